@@ -11,4 +11,7 @@ Public Class PageData
     Function GetPageData(ByVal index As Long) As Object Implements PageDataInterface.GetPageData
         Return New Object()
     End Function
+    ' Nothing to read; the default source stays empty.
+    Sub ReadPageData() Implements PageDataInterface.ReadPageData
+    End Sub
 End Class

@@ -6,4 +6,5 @@ Imports System
 Public Interface PageDataInterface
     ReadOnly Property PageDataCount() As Long
     Function GetPageData(ByVal index As Long) As Object
+    Sub ReadPageData()
 End Interface
