@@ -172,7 +172,19 @@ Public Class ParentPageData2
     ''' 全体のデータを読み込む
     ''' </summary>
     Public Sub ReadPageData() Implements RensaNo.PageDataInterface.ReadPageData
-
+        Me.Clear()
+        'データ(1)のダミー情報を子データクラスに詰め替える
+        Dim source As New ParentPageData1
+        source.ReadPageData()
+        For Each data As String In source
+            Dim row As New ChildPageData1
+            row.SetPageData(data)
+            Dim child As New ChildPageData2
+            child.Create = row.Create
+            child.Title = row.Title
+            child.Open = row.Open
+            Me.Add(child)
+        Next
     End Sub
 #End Region
 #End Region
