@@ -74,6 +74,18 @@ Public Class PagerTest
     End Sub
 
     <Fact>
+    Public Sub UpdateAfterTheDataShrinksShowsTheNewLastPage()
+        Dim pager = NewPager(NewSource(25))
+        pager.LastPage()
+        pager.SetData(NewSource(3))
+        _log.Clear()
+        pager.Update()
+        Assert.Equal(1, pager.PageNo)
+        Assert.Equal({"before", "T0@0", "T1@1", "T2@2", "after"}, _log)
+        Assert.Equal({False, False, False, False}, Buttons(pager))
+    End Sub
+
+    <Fact>
     Public Sub ButtonsShowOnlyWherePagesLieThatWay()
         Dim pager = NewPager(NewSource(11))
         Assert.Equal({False, False, True, True}, Buttons(pager))

@@ -178,7 +178,7 @@ Public NotInheritable Class Pager
     End Sub
 
     Sub NextPage()
-        ' Unchecked here; SetPageSettings steps back if the page starts past existing rows.
+        ' Unchecked here; SetPageSettings goes to the last page if the page starts past existing rows.
         mvarPageNo += 1
         SetPageSettings()
         Display()
@@ -216,9 +216,9 @@ Public NotInheritable Class Pager
             ' 1-based first row: page 3 at 10 per page starts at 21.
             mvarOffsetStart = (mvarPageNo * mvarPerPage) - mvarPerPage + 1
 
-            ' Past the data, e.g. after NextPage on the last page; step back one page.
+            ' Past the data, e.g. after NextPage on the last page or Update on shrunk data; go to the last page.
             If (mvarOffsetStart > mvarDataCount) Then
-                mvarPageNo -= 1
+                mvarPageNo = CLng(Math.Ceiling(mvarDataCount / mvarPerPage))
                 mvarOffsetStart = (mvarPageNo * mvarPerPage) - mvarPerPage + 1
             End If
 
@@ -251,7 +251,7 @@ Public NotInheritable Class Pager
             mvarNextBtnVisible = True
         End If
 
-        ' Still past the end after one step back; steps back again, after the buttons were set.
+        ' Past the end; steps back, after the buttons were set.
         If mvarOffsetStart > mvarOffsetEnd Then
             mvarPageNo -= 1
             mvarOffsetStart = (mvarPageNo * mvarPerPage) - mvarPerPage + 1
