@@ -14,8 +14,9 @@ Public Class Form1
     Private _page_data As New ParentPageData2               '親データクラス(Pagerに渡すデータクラス)
     Private _child_data As New ChildPageData2               '子データクラス(Pagerから受け取ったデータを子データクラスに設定して処理する)
     ''' <summary>
-    ''' The designer builds exactly five rows, and OnEnableRow and OnDisableRow use a literal Mod 5.
-    ''' This value must stay equal to both, or rows are missed or indexing goes past the arrays.
+    ''' The designer builds exactly five rows, and OnEnableRow and OnDisableRow take the row slot as
+    ''' the offset Mod this value. It must stay equal to the designer's rows, or rows are missed or
+    ''' indexing goes past the arrays.
     ''' </summary>
     Private Const CON_PER_PAGES As Integer = 5              '1ページあたりの最大表示数
 
@@ -120,7 +121,7 @@ Public Class Form1
         '--------------------------------------------------------------------------------------------------
         ' 表示インデックスを取得する。
         '--------------------------------------------------------------------------------------------------
-        Dim index As Long = offset Mod 5
+        Dim index As Long = offset Mod CON_PER_PAGES
 
         '--------------------------------------------------------------------------------------------------
         ' 該当行のデータを子データクラスに取得する。
@@ -131,8 +132,8 @@ Public Class Form1
         ' 該当行のボタンコントロール設定を行う。
         '--------------------------------------------------------------------------------------------------
         pnlMeisai.RowCount += 1
-        ' The slot is offset Mod 5. For example, offset 7 fills index 2, the third row. A page's
-        ' rows land in slots 0 to 4 only when the page starts at a multiple of 5.
+        ' The slot is offset Mod CON_PER_PAGES. For example, offset 7 fills index 2, the third row.
+        ' A page's rows land in slots 0 to 4 only when the page starts at a multiple of 5.
         _list_create(index).Visible = True
         _list_create(index).Enabled = True
         _list_create(index).Text = _child_data.Create
@@ -155,7 +156,7 @@ Public Class Form1
         '--------------------------------------------------------------------------------------------------
         ' 表示インデックスを取得する。
         '--------------------------------------------------------------------------------------------------
-        Dim index As Long = offset Mod 5
+        Dim index As Long = offset Mod CON_PER_PAGES
 
         '--------------------------------------------------------------------------------------------------
         ' 該当行のボタンコントロール設定を行う。
